@@ -1,5 +1,5 @@
 Imports LS
-Namespace Global.GARTATRO
+Namespace Global.LS
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
 
