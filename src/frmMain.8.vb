@@ -54,8 +54,8 @@ Partial Public Class frmMain
             'Write settings to trace
             WriteMessage(ResMsg.GetString("Trace_Open") & CStr(ActivePort) & " @ " & CommPort.BaudRate.ToString & "-" & CommPort.DataBit.ToString & "-" & ParityAnswer & "-" & StopBitAnswer, True)
 
-            'Open Commport
-            lbStatusLine.Text = ResMsg.GetString("Status_NotChecked")
+            'Open Commport; at the start the status of the configuration file stays
+            If Not Startup Then lbStatusLine.Text = ResMsg.GetString("Status_NotChecked")
             ' ActivePort is a 1-based port number. The read timer starts only after Open succeeds.
             CommPort.Open(ActivePort)
 
