@@ -84,7 +84,13 @@ Public Class Driver
         Return Title
     End Function
 
+    ''' <summary>
+    ''' Closes the window from the first tab, so that a warning for leaving the Tracking tab comes
+    ''' and is answered first.
+    ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
+        If Form.IsDisposed Then Return
+        Dialog(Sub() SelectTab(Find(Of Control)("GroupBox4")))
         Form.Dispose()
     End Sub
 
