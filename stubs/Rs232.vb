@@ -104,17 +104,15 @@ Public Class Rs232
         Dim Id As String = ModuleNumber.ToString
         If Not Line.StartsWith("s" & Id) Then Exit Sub
         Dim Command As String = Line.Substring(Id.Length + 1)
-        Dim Found As Match = Regex.Match(Command, "^(vm\+[01]|ve\+\d{3}|v\+\d{8}\+\d{8}|1\+\d{8}\+\d{8}|2\+\d{8}\+\d{8}|s|A\+\d{8})$")
-
-        If Found.Success Then
+        If Regex.IsMatch(Command, "^(vm\+[01]|ve\+\d{3}|v\+\d{8}\+\d{8}|1\+\d{8}\+\d{8}|2\+\d{8}\+\d{8}|s|A\+\d{8})$") Then
             ' Configuration: kept under its command name and acknowledged.
             Dim Name As String = Regex.Match(Command, "^[^+]+").Value
             Configuration(Name) = Command
             Send(Id & Name & "?")
         ElseIf Command = "g" Then
-            Send(Id & Measure("g", "LS_MODULE_DISTANCE", 12345))
+            Send(Id & Measure("g"))
         ElseIf Command = "t" Then
-            Send(Id & Measure("t", "LS_MODULE_TEMPERATURE", 235))
+            Send(Id & Measure("t"))
         ElseIf Command = "o" OrElse Command = "p" Then
             LaserOn = (Command = "o")
             Send(Id & "?")
@@ -142,10 +140,17 @@ Public Class Rs232
         End If
     End Sub
 
-    Private Function Measure(ByVal Kind As String, ByVal Setting As String, ByVal DefaultValue As Long) As String
+    ''' <summary>
+    ''' A temperature for "t", else a distance, as the answer to the command Kind.
+    ''' </summary>
+    Private Function Measure(ByVal Kind As String) As String
         Dim Value As Long
         Try
-            Value = SettingOf(Setting, DefaultValue)
+            If Kind = "t" Then
+                Value = SettingOf("LS_MODULE_TEMPERATURE", 235)
+            Else
+                Value = SettingOf("LS_MODULE_DISTANCE", 12345)
+            End If
         Catch exc As InvalidCastException
             Return "@" & ErrorMeasurement
         End Try
@@ -162,7 +167,7 @@ Public Class Rs232
         Dim Samples As Long = CLng(Math.Floor((DateTime.Now - TrackingStart).Ticks / TrackingPeriod.Ticks)) + 1
         Dim NewSamples As Long = Samples - SamplesReadOut
         SamplesReadOut = Samples
-        Dim Value As String = Measure("q", "LS_MODULE_DISTANCE", 12345)
+        Dim Value As String = Measure("q")
         If Value.StartsWith("@") Then Return Value
         Return Value & "+" & Math.Min(NewSamples, 2)
     End Function
