@@ -362,7 +362,7 @@ Partial Public Class frmMain
 
                     'Extract temperature, relevant since the temperature is built on as a string
                     'Pay attention to the way the gain is applied
-                    ValueSingle = CSng(ReadBuf.Substring(4, 8))
+                    ValueSingle = CSng(ReadBuf.Substring(3, 9))
                     ' The gain is fixed at 0.1 and there is no rounding, so raw 235 displays as
                     ' 23.5.
                     Dim CurrentTemperature As Single = ValueSingle * 0.1F

@@ -80,10 +80,15 @@ Public Class ModuleTest
 
     <Fact>
     Public Sub Temperature_IsShownInDegrees()
-        Using Driver As New Driver
-            Driver.Click("btStartTemp")
-            Assert.True(Driver.WaitFor(Function() Driver.Text("lbTemp") = (23.5F).ToString))
-        End Using
+        Environment.SetEnvironmentVariable("LS_MODULE_TEMPERATURE", "-47")
+        Try
+            Using Driver As New Driver
+                Driver.Click("btStartTemp")
+                Assert.True(Driver.WaitFor(Function() Driver.Text("lbTemp") = (-4.7F).ToString))
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("LS_MODULE_TEMPERATURE", Nothing)
+        End Try
     End Sub
 
     <Fact>
