@@ -40,11 +40,9 @@ Public Class Rs232
     ' The module's state
     Private ModuleNumber As Integer = 0
     Private ModuleSpeed As Integer = 7
-    Private LaserOn As Boolean = False
     Private TrackingPeriod As TimeSpan = TimeSpan.Zero
     Private TrackingStart As DateTime
     Private SamplesReadOut As Long
-    Private Configuration As New Dictionary(Of String, String)
 
     ' Error codes of the module
     Private Const ErrorSyntax As String = "E203"
@@ -105,27 +103,20 @@ Public Class Rs232
         If Not Line.StartsWith("s" & Id) Then Exit Sub
         Dim Command As String = Line.Substring(Id.Length + 1)
         If Regex.IsMatch(Command, "^(vm\+[01]|ve\+\d{3}|v\+\d{8}\+\d{8}|1\+\d{8}\+\d{8}|2\+\d{8}\+\d{8}|s|A\+\d{8})$") Then
-            ' Configuration: kept under its command name and acknowledged.
-            Dim Name As String = Regex.Match(Command, "^[^+]+").Value
-            Configuration(Name) = Command
-            Send(Id & Name & "?")
-        ElseIf Command = "g" Then
-            Send(Id & Measure("g"))
-        ElseIf Command = "t" Then
-            Send(Id & Measure("t"))
+            ' Configuration: acknowledged under its command name.
+            Send(Id & Regex.Match(Command, "^[^+]+").Value & "?")
+        ElseIf Command = "g" OrElse Command = "t" Then
+            Send(Id & Measure(Command))
         ElseIf Command = "o" OrElse Command = "p" Then
-            LaserOn = (Command = "o")
             Send(Id & "?")
         ElseIf Command = "c" Then
             TrackingPeriod = TimeSpan.Zero
-            LaserOn = False
             Send(Id & "?")
         ElseIf Regex.IsMatch(Command, "^f\+\d{1,8}$") Then
             ' A value every n x 10 ms, the first at once; n = 0 takes one every 10 ms.
             TrackingPeriod = TimeSpan.FromMilliseconds(10 * Math.Max(1, CLng(Command.Substring(2))))
             TrackingStart = DateTime.Now
             SamplesReadOut = 0
-            LaserOn = True
             Send(Id & "?")
         ElseIf Command = "q" Then
             Send(Id & ReadOutTracking())
