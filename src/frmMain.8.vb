@@ -999,7 +999,7 @@ Partial Public Class frmMain
             'Disable Start-tracking button
             btStartTracking.Enabled = False
 
-        Catch exc As InvalidCastException
+        Catch exc As Exception When TypeOf exc Is InvalidCastException OrElse TypeOf exc Is OverflowException
             MessageBox.Show(ResMsg.GetString("FormatCheck_Line1"), _
                             ResMsg.GetString("FormatCheck_Title"), _
                             MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -1110,7 +1110,7 @@ Partial Public Class frmMain
             btStartSampledReadOut.Enabled = False
             btStopSampledReadOut.Enabled = True
 
-        Catch exc As InvalidCastException
+        Catch exc As Exception When TypeOf exc Is InvalidCastException OrElse TypeOf exc Is OverflowException
             MessageBox.Show(ResMsg.GetString("FormatCheck_Line1"), _
                             ResMsg.GetString("FormatCheck_Title"), _
                             MessageBoxButtons.OK, MessageBoxIcon.Warning)

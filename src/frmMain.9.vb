@@ -194,7 +194,7 @@ Partial Public Class frmMain
             End If
 
             lbStatusLine.Text = ResMsg.GetString("Status_DownloadOk")
-        Catch ex As System.InvalidCastException
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
             MessageBox.Show(ResMsg.GetString("FormatCheck_Line1"), ResMsg.GetString("FormatCheck_Title"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Catch ex As ApplicationException
             Dim Str As String
@@ -470,7 +470,7 @@ Partial Public Class frmMain
             writer.Write(CSng(tbLevelOff2.Text))
             writer.Write(cbAutoMode.Checked)
             writer.Write(CSng(tbAutoSampleTime.Text))
-        Catch ex As InvalidCastException
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
             MessageBox.Show(ResMsg.GetString("FormatCheck_Line1"), ResMsg.GetString("FormatCheck_Title"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Finally
             If Not s Is Nothing Then s.Close()
