@@ -216,7 +216,7 @@ Partial Public Class frmMain
         Try
 
             'Do While not ok answer is found or no three time-outs occured, read commports
-            Do While AnswerFound = 0 And WaitCount <= 3
+            Do While AnswerFound = 0 And WaitCount <= MaxIterTimeOut
                 ' WaitCount starts at 1, so the loop makes at most three passes. A silent module
                 ' costs about three times TimeOut before 0 is returned.
                 WaitCount = WaitCount + 1
@@ -410,13 +410,11 @@ Partial Public Class frmMain
 
                 'Version module
                 'Answer from module
-                If (ReadBufMsg = ReadBufCmd & "N00N") AndAlso (ReadBuf.Length >= MaxTextLines) Then
+                If (ReadBufMsg = ReadBufCmd & "N00N") AndAlso (ReadBuf.Length >= (7 + 4 + 4 + 4)) Then
 
                     'Software Version (4 characters: S9.99)
                     txtVerSWInterface.Text = ReadBuf.Substring(7, 4)
-                    ' The module version ends at index 18, so a shorter reply throws after the
-                    ' first fields are set. The exception is swallowed and txtVerSWModule keeps
-                    ' its old text.
+                    ' The module version ends at index 18, within the 19 characters checked above.
                     txtVerSWBoard.Text = ReadBuf.Substring(11, 4)
                     txtVerSWModule.Text = ReadBuf.Substring(15, 4)
 

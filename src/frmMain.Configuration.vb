@@ -282,28 +282,28 @@ Partial Public Class frmMain
 
             ' The module number is reset to 0 to match the combo box index, which SetDefault also
             ' puts at 0.
-            ModuleID = 0
+            ModuleID = DefModuleID
             cbModuleID.SelectedIndex = ModuleID
         End If
     End Sub
     Private Sub SetDefault()
         ' ModuleID
-        cbModuleID.SelectedIndex = 0
+        cbModuleID.SelectedIndex = DefModuleID
 
         ' serial port
-        ActivePort = 1
+        ActivePort = DefActivePort
         ' Ports are numbered from 1 and the combo box from 0, so port 1 is index 0.
         cbPort.SelectedIndex = ActivePort - 1
 
         ' This value is both the argument to SetPortSettings and the combo box index, so the two
         ' must stay equal.
-        ActivePortSettings = 7
+        ActivePortSettings = DefActivePortSettings
         SetPortSettings(ActivePortSettings)
         cbPortSettings.SelectedIndex = ActivePortSettings
 
-        ' This always selects case 1, mm. The case numbers match the unit bytes stored in the
+        ' DefDistUnit selects case 1, mm. The case numbers match the unit bytes stored in the
         ' config file.
-        Select Case 1
+        Select Case DefDistUnit
             Case 1
                 rbUnitMm.Checked = True
             Case 2
@@ -313,9 +313,9 @@ Partial Public Class frmMain
         End Select
 
         ' tracking
-        tbSampleTimeTracking.Text = CStr(1.0F)
+        tbSampleTimeTracking.Text = CStr(DefSampleTimeTracking)
 
-        Select Case 1
+        Select Case DefDistUnitTracking
             Case 1
                 rbUnitMmTracking.Checked = True
             Case 2
@@ -324,24 +324,24 @@ Partial Public Class frmMain
                 rbUnitMTracking.Checked = True
         End Select
 
-        cbFastTracking.Checked = False
+        cbFastTracking.Checked = DefFastTracking
 
         ' readout
-        tbSampleTimeReadOut.Text = CStr(1.0F)
+        tbSampleTimeReadOut.Text = CStr(DefSampleTimeReadOut)
 
-        rbMinLevel0.Checked = False
-        rbMinLevel4.Checked = True
+        rbMinLevel0.Checked = Not DefMinLevel4
+        rbMinLevel4.Checked = DefMinLevel4
 
         ' configuration
-        tbErrorLevel.Text = CStr(0.0F)
-        tbMinDist.Text = CStr(0.0F)
+        tbErrorLevel.Text = CStr(DefErrorLevel)
+        tbMinDist.Text = CStr(DefMinDist)
         tbMaxDist.Text = CStr(DefMaxDist)
         tbLevelOn1.Text = CStr(DefLevelOn1)
         tbLevelOff1.Text = CStr(DefLevelOff1)
         tbLevelOn2.Text = CStr(DefLevelOn2)
         tbLevelOff2.Text = CStr(DefLevelOff2)
-        cbAutoMode.Checked = False
-        tbAutoSampleTime.Text = CStr(1.0F)
+        cbAutoMode.Checked = DefAutoMode
+        tbAutoSampleTime.Text = CStr(DefAutoSampleTime)
     End Sub
 
     ''' <summary>

@@ -185,9 +185,9 @@ Partial Public Class frmMain
     Const DefModuleID As Integer = 0
     Const DefActivePort As Integer = 1
     Const DefActivePortSettings As Integer = 7
-    Const DefDistUnit As Byte = 1 ' m
+    Const DefDistUnit As Byte = 1 ' mm
     Const DefSampleTimeTracking As Single = 1
-    Const DefDistUnitTracking As Byte = 1 ' m
+    Const DefDistUnitTracking As Byte = 1 ' mm
     Const DefFastTracking As Boolean = False ' off
     Const DefSampleTimeReadOut As Single = 1
     Const DefMinLevel4 As Boolean = True ' Set Quality Level 4
