@@ -109,9 +109,8 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Each step is a send/reply exchange with the module, with the module number embedded in both.
     ''' A zero return aborts the remaining steps, but commands already acknowledged stay applied. A
-    ''' text box that fails to convert is reported as a format error before or between sends. A
-    ''' value too large for CInt raises OverflowException, which neither handler catches, so it
-    ''' leaves this handler after Finally re-enables the tabs.
+    ''' text box that fails to convert, or holds a value too large for CInt, is reported as a
+    ''' format error before or between sends.
     ''' </summary>
     Private Sub btDownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btDownload.Click
         Try
