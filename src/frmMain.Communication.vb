@@ -551,7 +551,7 @@ Partial Public Class frmMain
     Private Sub WriteMessage(ByVal message As String, ByVal linefeed As Boolean)
 
         Dim CountTextLines As Integer
-        Dim PrevioLines() As String
+        Dim PreviousLines() As String
 
         tbTrace.Text += message
 
@@ -564,10 +564,10 @@ Partial Public Class frmMain
 
             'Find out number of lines
             'Fill array with lines from textbox
-            PrevioLines = tbTrace.Lines
+            PreviousLines = tbTrace.Lines
 
             'Remove first part of lines
-            If PrevioLines.GetUpperBound(0) > MaxTextLines Then
+            If PreviousLines.GetUpperBound(0) > MaxTextLines Then
 
                 'Remove all text
                 tbTrace.Text = ""
@@ -580,7 +580,7 @@ Partial Public Class frmMain
                 Do
 
                     'Add the rest of the lines
-                    tbTrace.Text += PrevioLines(CountTextLines) & vbCrLf
+                    tbTrace.Text += PreviousLines(CountTextLines) & vbCrLf
 
                     'Add one to counter
                     CountTextLines = CountTextLines + 1

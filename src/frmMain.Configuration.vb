@@ -24,12 +24,8 @@ Partial Public Class frmMain
 #End Region
 
 #Region "Attributes"
-    ' Com-Settings
-
     ' Module-Settings
     Private Const CountAnswerSampled_Reload As Integer = 10
-
-    ' ResouceManager
 #End Region
 
 #Region "Tracking Settings"
@@ -83,15 +79,15 @@ Partial Public Class frmMain
     Private Sub UnitChangedTracking(ByVal NewDistGain As Single)
         Try
             Dim OldDistGain As Single
-            Dim OldDist As Single
+            Dim CurrentDistance As Single
 
             OldDistGain = DistGainTracking
             DistGainTracking = NewDistGain
 
-            OldDist = CSng(lbDistTracking.Text)
-            OldDist = OldDist * (DistGainTracking / OldDistGain)
+            CurrentDistance = CSng(lbDistTracking.Text)
+            CurrentDistance = CurrentDistance * (DistGainTracking / OldDistGain)
 
-            lbDistTracking.Text = CStr(CInt(OldDist))
+            lbDistTracking.Text = CStr(CInt(CurrentDistance))
         Catch ex As Exception
         End Try
     End Sub
@@ -513,30 +509,20 @@ Partial Public Class frmMain
         End If
     End Sub
     Private Sub LoadConfigDefault()
-        Dim Name As String
         ' This is a relative path, so it resolves against the current working directory. Only a
         ' missing file is caught here. Read errors inside the file are handled by ReadConfigFile
         ' itself.
-        Name = "Default.cfg"
-
         Try
             lbStatusLine.Text = "OK"
-            ReadConfigFile(Name)
-        Catch execption As FileNotFoundException
+            ReadConfigFile("Default.cfg")
+        Catch ex As FileNotFoundException
             lbStatusLine.Text = ResMsg.GetString("Status_NoDefault")
             SetDefault()
         End Try
     End Sub
     Private Sub SaveConfigDefault()
-        Dim Name As String
-        Name = "Default.cfg"
-
-        WriteConfigFile(Name)
+        WriteConfigFile("Default.cfg")
     End Sub
-#End Region
-
-
-#Region "Set UI"
 #End Region
 
 End Class
