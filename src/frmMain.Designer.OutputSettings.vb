@@ -1,5 +1,3 @@
-Imports LS
-Namespace Global.LS
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
 
@@ -372,4 +370,3 @@ Partial Class frmMain
 #End Region
 
 End Class
-End Namespace
